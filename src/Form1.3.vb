@@ -511,6 +511,17 @@ Partial Public Class Form1
         End With
     End Sub
     ''' <summary>
+    ''' Makes the variable columns 0 to num_variables - 1 of DataGridView3 read-only, as InitGrid2
+    ''' does for DataGridView2.
+    ''' </summary>
+    Sub InitGrid3()
+        For iii = 0 To DataGridView3.Rows.Count - 1
+            For jjj = 0 To num_variables - 1
+                DataGridView3.Rows(iii).Cells(jjj).ReadOnly = True
+            Next
+        Next
+    End Sub
+    ''' <summary>
     ''' Zeroes the same cells as the loop at the end of InitGrid and leaves ReadOnly untouched.
     ''' </summary>
     Sub InactGrid()

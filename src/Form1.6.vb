@@ -3,6 +3,11 @@ Partial Public Class Form1
     Inherits Form
 
     ''' <summary>
+    ''' The 0-based index of the result column that Button71 grades.
+    ''' </summary>
+    Dim n_result As Integer
+
+    ''' <summary>
     ''' Grades the truth table in DataGridView2 for the exercise in num_job2, using the column
     ''' number typed in TextBox12. Each case compares rows 0 to 7 of that column with a fixed
     ''' pattern of eight values. On a full match, the exercise's button turns YellowGreen and is

@@ -248,6 +248,15 @@ Partial Public Class Form1
         Init_tab2()
     End Sub
 
+    ''' <summary>
+    ''' Resets DataGridView2 for the exercise just chosen: fresh variable columns, answer columns
+    ''' zeroed.
+    ''' </summary>
+    Sub Init_tab2()
+        InitGrid2()
+        InactGrid2()
+    End Sub
+
 #End Region
 
 #Region "Панель инструментов"
@@ -437,6 +446,37 @@ Partial Public Class Form1
 
         Loop
 
+    End Sub
+
+    ''' <summary>
+    ''' Zeroes the parser's counters and arrays, so a second expression starts clean. kol_skobok
+    ''' takes a non-zero num_skobok(j, 2) for an already matched bracket.
+    ''' </summary>
+    Sub clear_all()
+        num_variables = 0
+        num_operations = 0
+        kol_skobok_o = 0
+        kol_skobok_z = 0
+        Array.Clear(num_skobok, 0, num_skobok.Length)
+        Array.Clear(s_col, 0, s_col.Length)
+        Array.Clear(s_column, 0, s_column.Length)
+        Array.Clear(log_variables, 0, log_variables.Length)
+        Array.Clear(num_log_variables, 0, num_log_variables.Length)
+        Array.Clear(log_operations, 0, log_operations.Length)
+        Array.Clear(num_log_operations, 0, num_log_operations.Length)
+    End Sub
+
+    ''' <summary>
+    ''' Empties DataGridView3, so an expression that is then rejected leaves no old table.
+    ''' </summary>
+    Sub Init_auto()
+        DataGridView3.Rows.Clear()
+    End Sub
+
+    Sub Zapoln_result()
+        For k As Integer = 0 To UBound(log_result)
+            log_result(k) = 0
+        Next
     End Sub
 
 #Region "Работа с лог. переменными"

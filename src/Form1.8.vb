@@ -44,7 +44,7 @@ Partial Public Class Form1
                     c2 = DataGridView3.Rows(i).Cells(iss2).Value
                     ' Equivalence as (not a or b) and (a or not b) on Booleans. True converts to
                     ' -1, so Math.Abs is needed to store 1 rather than -1.
-                    DataGridView3.Rows(i).Cells(k_st).Value = Math.Abs((Not c1 Or c2) And (c1 Or Not c2))
+                    DataGridView3.Rows(i).Cells(k_st).Value = Math.Abs(CInt((Not c1 Or c2) And (c1 Or Not c2)))
                     log_result(i) = DataGridView3.Rows(i).Cells(k_st).Value()
                 Next
         End Select
