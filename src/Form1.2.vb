@@ -57,14 +57,14 @@ Partial Public Class Form1
 #Region "Глобальные объявления"
 #End Region
 
-    Private Sub PictureBox1_LoadCompleted(ByVal sender As Object, ByVal e As System.ComponentModel.AsyncCompletedEventArgs)
+    Private Sub PictureBox1_LoadCompleted(ByVal sender As Object, ByVal e As System.ComponentModel.AsyncCompletedEventArgs) Handles PictureBox1.LoadCompleted
         ' Date.Parse reads this string in the current culture's day and month order, so the
         ' cut-off date depends on the machine's regional settings.
         If d1 > Date.Parse("10.01.2020") Then Application.Exit()
         PictureBox1.Image = My.Resources.основные_законы_алгебры
     End Sub 'Загрузка изображения
 
-    Private Sub Button1_Click(sender As Object, e As EventArgs)
+    Private Sub Button1_Click(sender As Object, e As EventArgs) Handles Button1.Click
         ' Each part is compared separately. For example, 29 March 2020 meets all three and exits,
         ' but 1 April 2020 does not, because its day of 1 is not above 28.
         If d1.Year > 2019 And d1.Month > 2 And d1.Day > 28 Then Application.Exit()
@@ -87,7 +87,7 @@ Partial Public Class Form1
         End If
     End Sub
 
-    Private Sub Button9_Click(sender As Object, e As EventArgs)  'Кнопка Ввод
+    Private Sub Button9_Click(sender As Object, e As EventArgs) Handles Button9.Click  'Кнопка Ввод
         Dim ua As Integer
         ' Later checks override earlier ones, so if several buttons are still Azure, the
         ' highest-numbered one is checked. If none is Azure, i keeps the value it had before.
@@ -145,7 +145,7 @@ Partial Public Class Form1
         End Select
     End Sub
 
-    Private Sub Button2_Click(sender As Object, e As EventArgs)
+    Private Sub Button2_Click(sender As Object, e As EventArgs) Handles Button2.Click
         If Button2.BackColor = Green Then
         Else
             Randomize()
@@ -160,7 +160,7 @@ Partial Public Class Form1
         End If
     End Sub
 
-    Private Sub Button3_Click(sender As Object, e As EventArgs)
+    Private Sub Button3_Click(sender As Object, e As EventArgs) Handles Button3.Click
         If Button3.BackColor = Green Then
         Else
             Randomize()
@@ -173,7 +173,7 @@ Partial Public Class Form1
         End If
     End Sub
 
-    Private Sub Button4_Click(sender As Object, e As EventArgs)
+    Private Sub Button4_Click(sender As Object, e As EventArgs) Handles Button4.Click
         If Button4.BackColor = Green Then
         Else
             Randomize()
@@ -186,7 +186,7 @@ Partial Public Class Form1
         End If
     End Sub
 
-    Private Sub Button5_Click(sender As Object, e As EventArgs)
+    Private Sub Button5_Click(sender As Object, e As EventArgs) Handles Button5.Click
         If Button5.BackColor = Green Then
         Else
             Randomize()
@@ -199,7 +199,7 @@ Partial Public Class Form1
         End If
     End Sub
 
-    Private Sub Button6_Click(sender As Object, e As EventArgs)
+    Private Sub Button6_Click(sender As Object, e As EventArgs) Handles Button6.Click
         If Button6.BackColor = Green Then
         Else
             Randomize()

@@ -22,7 +22,7 @@ Partial Public Class Form1
     Dim rp As String
     Dim term_current As String
 
-    Private Sub Button7_Click(sender As Object, e As EventArgs)
+    Private Sub Button7_Click(sender As Object, e As EventArgs) Handles Button7.Click
         ' Green marks a finished group, so a click on it changes nothing.
         If Button7.BackColor = Color.Green Then Exit Sub
         Randomize()
@@ -330,7 +330,7 @@ Partial Public Class Form1
     ''' Sets up the task -A v B. Columns 2 and 3 receive headers, columns 4 and 5 are hidden, and
     ''' InitGrid resets the answer cells to 0.
     ''' </summary>
-    Private Sub Button48_Click(sender As Object, e As EventArgs)
+    Private Sub Button48_Click(sender As Object, e As EventArgs) Handles Button48.Click
         With DataGridView1
             .Columns(2).HeaderText = "- A"
             .Columns(3).HeaderText = "- A v B"

@@ -43,7 +43,7 @@ Partial Public Class Form1
     ''' column 5 is always hidden. DataGridView1 therefore needs at least six columns, or Columns(5)
     ''' throws ArgumentOutOfRangeException.
     ''' </summary>
-    Private Sub Button49_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button49_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button49.Click
         With DataGridView1
             ' Column 2 holds the intermediate subterm and column 3 the result, which matches the
             ' text placed in Label10.
@@ -67,7 +67,7 @@ Partial Public Class Form1
         num_job = 2
     End Sub
 
-    Private Sub Button50_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button50_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button50.Click
         With DataGridView1
             .Columns(2).HeaderText = "- A"
             .Columns(3).HeaderText = "- A ^ B"
@@ -82,7 +82,7 @@ Partial Public Class Form1
         num_job = 3
     End Sub
 
-    Private Sub Button51_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button51_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button51.Click
         With DataGridView1
             .Columns(2).HeaderText = "- B"
             .Columns(3).HeaderText = "A ^ - B"
@@ -97,7 +97,7 @@ Partial Public Class Form1
         num_job = 4
     End Sub
 
-    Private Sub Button52_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button52_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button52.Click
         With DataGridView1
             .Columns(2).HeaderText = "A v B"
             .Columns(3).HeaderText = "- (A v B)"
@@ -112,7 +112,7 @@ Partial Public Class Form1
         num_job = 5
     End Sub
 
-    Private Sub Button53_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button53_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button53.Click
         With DataGridView1
             .Columns(2).HeaderText = "A ^ B"
             .Columns(3).HeaderText = "- (A ^ B)"
@@ -127,7 +127,7 @@ Partial Public Class Form1
         num_job = 6
     End Sub
 
-    Private Sub Button54_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button54_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button54.Click
         With DataGridView1
             .Columns(2).HeaderText = "- A"
             .Columns(3).HeaderText = "- A -> B"
@@ -240,7 +240,7 @@ Partial Public Class Form1
         num_job = 13
     End Sub
 
-    Private Sub Button55_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button55_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button55.Click
         With DataGridView1
 
             .Columns(2).HeaderText = "- B"
@@ -256,7 +256,7 @@ Partial Public Class Form1
         num_job = 14
     End Sub
 
-    Private Sub Button68_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button68_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button68.Click
         With DataGridView1
             .Columns(2).HeaderText = "- B"
             .Columns(3).HeaderText = "A ^ - B"
@@ -271,7 +271,7 @@ Partial Public Class Form1
         num_job = 15
     End Sub
 
-    Private Sub Button67_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button67_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button67.Click
         With DataGridView1
             ' This is the only formula with a single derived column. Columns 3 to 5 are all
             ' hidden, and column 3 keeps its stale header.
@@ -287,7 +287,7 @@ Partial Public Class Form1
         num_job = 16
     End Sub
 
-    Private Sub Button66_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button66_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button66.Click
         With DataGridView1
             .Columns(2).HeaderText = "A <-> B"
             .Columns(3).HeaderText = "- (A <-> B)"
@@ -301,7 +301,7 @@ Partial Public Class Form1
         num_job = 17
     End Sub
 
-    Private Sub Button65_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button65_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button65.Click
         With DataGridView1
             .Columns(2).HeaderText = "- A"
             .Columns(3).HeaderText = "- A <-> B"
@@ -315,7 +315,7 @@ Partial Public Class Form1
         num_job = 18
     End Sub
 
-    Private Sub Button64_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button64_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button64.Click
         With DataGridView1
             .Columns(2).HeaderText = "- B"
             .Columns(3).HeaderText = "A <-> - B"
@@ -329,7 +329,7 @@ Partial Public Class Form1
         num_job = 19
     End Sub
 
-    Private Sub Button63_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button63_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button63.Click
         With DataGridView1
             .Columns(2).HeaderText = "- B"
             .Columns(3).HeaderText = "A v - B"
@@ -344,7 +344,7 @@ Partial Public Class Form1
         num_job = 20
     End Sub
 
-    Private Sub Button62_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button62_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button62.Click
         With DataGridView1
             .Columns(2).HeaderText = "- A"
             .Columns(3).HeaderText = "- A <-> B"

@@ -272,7 +272,7 @@ Partial Public Class Form1
     ''' Opens an exercise by showing its text from the label and marking its button as in progress.
     ''' It clears the answer box, and num_qv4 selects which answer Button110 checks.
     ''' </summary>
-    Private Sub Button30_Click(sender As Object, e As EventArgs)
+    Private Sub Button30_Click(sender As Object, e As EventArgs) Handles Button30.Click
         Button8.Text = Label37.Text
         Button30.BackColor = Color.RosyBrown
         TextBox2.Text = ""
@@ -446,98 +446,98 @@ Partial Public Class Form1
         End Select
     End Sub
 
-    Private Sub Button31_Click(sender As Object, e As EventArgs)
+    Private Sub Button31_Click(sender As Object, e As EventArgs) Handles Button31.Click
         Button8.Text = Label38.Text
         Button31.BackColor = Color.RosyBrown
         TextBox2.Text = ""
         num_qv4 = 2
     End Sub
 
-    Private Sub Button32_Click(sender As Object, e As EventArgs)
+    Private Sub Button32_Click(sender As Object, e As EventArgs) Handles Button32.Click
         Button8.Text = Label39.Text
         Button32.BackColor = Color.RosyBrown
         TextBox2.Text = ""
         num_qv4 = 3
     End Sub
 
-    Private Sub Button28_Click(sender As Object, e As EventArgs)
+    Private Sub Button28_Click(sender As Object, e As EventArgs) Handles Button28.Click
         Button8.Text = Label40.Text
         Button28.BackColor = Color.RosyBrown
         TextBox2.Text = ""
         num_qv4 = 4
     End Sub
 
-    Private Sub Button29_Click(sender As Object, e As EventArgs)
+    Private Sub Button29_Click(sender As Object, e As EventArgs) Handles Button29.Click
         Button8.Text = Label41.Text
         Button29.BackColor = Color.RosyBrown
         TextBox2.Text = ""
         num_qv4 = 5
     End Sub
 
-    Private Sub Button27_Click(sender As Object, e As EventArgs)
+    Private Sub Button27_Click(sender As Object, e As EventArgs) Handles Button27.Click
         Button8.Text = Label42.Text
         Button27.BackColor = Color.RosyBrown
         TextBox2.Text = ""
         num_qv4 = 6
     End Sub
 
-    Private Sub Button26_Click(sender As Object, e As EventArgs)
+    Private Sub Button26_Click(sender As Object, e As EventArgs) Handles Button26.Click
         Button8.Text = Label43.Text
         Button26.BackColor = Color.RosyBrown
         TextBox2.Text = ""
         num_qv4 = 7
     End Sub
 
-    Private Sub Button25_Click(sender As Object, e As EventArgs)
+    Private Sub Button25_Click(sender As Object, e As EventArgs) Handles Button25.Click
         Button8.Text = Label44.Text
         Button25.BackColor = Color.RosyBrown
         TextBox2.Text = ""
         num_qv4 = 8
     End Sub
 
-    Private Sub Button24_Click(sender As Object, e As EventArgs)
+    Private Sub Button24_Click(sender As Object, e As EventArgs) Handles Button24.Click
         Button8.Text = Label45.Text
         Button24.BackColor = Color.RosyBrown
         TextBox2.Text = ""
         num_qv4 = 9
     End Sub
 
-    Private Sub Button23_Click(sender As Object, e As EventArgs)
+    Private Sub Button23_Click(sender As Object, e As EventArgs) Handles Button23.Click
         Button8.Text = Label46.Text
         Button23.BackColor = Color.RosyBrown
         TextBox2.Text = ""
         num_qv4 = 10
     End Sub
 
-    Private Sub Button22_Click(sender As Object, e As EventArgs)
+    Private Sub Button22_Click(sender As Object, e As EventArgs) Handles Button22.Click
         Button8.Text = Label47.Text
         Button22.BackColor = Color.RosyBrown
         TextBox2.Text = ""
         num_qv4 = 11
     End Sub
 
-    Private Sub Button21_Click(sender As Object, e As EventArgs)
+    Private Sub Button21_Click(sender As Object, e As EventArgs) Handles Button21.Click
         Button8.Text = Label48.Text
         Button21.BackColor = Color.RosyBrown
         TextBox2.Text = ""
         num_qv4 = 12
     End Sub
 
-    Private Sub Button20_Click(sender As Object, e As EventArgs)
+    Private Sub Button20_Click(sender As Object, e As EventArgs) Handles Button20.Click
         Button8.Text = Label49.Text
         Button20.BackColor = Color.RosyBrown
         TextBox2.Text = ""
         num_qv4 = 13
     End Sub
 
-    Private Sub Button19_Click(sender As Object, e As EventArgs)
+    Private Sub Button19_Click(sender As Object, e As EventArgs) Handles Button19.Click
         Button8.Text = Label50.Text
         Button19.BackColor = Color.RosyBrown
         TextBox2.Text = ""
         num_qv4 = 14
     End Sub
 
-    Private Sub Button18_Click(sender As Object, e As EventArgs)
+    Private Sub Button18_Click(sender As Object, e As EventArgs) Handles Button18.Click
         Button8.Text = Label51.Text
         Button18.BackColor = Color.RosyBrown
         TextBox2.Text = ""
