@@ -364,7 +364,7 @@ Partial Public Class Form1
                     .Rows(0).Cells(0).Value = 1
                     .Rows(1).Cells(0).Value = 0
                 End With
-                kol_stolb = 21
+                kol_stolb = 1
             Case 2
                 For i = 1 To 4
                     DataGridView3.Rows.Add()
@@ -385,7 +385,7 @@ Partial Public Class Form1
                     .Rows(3).Cells(0).Value = 1
                     .Rows(3).Cells(1).Value = 1
                 End With
-                kol_stolb = 21
+                kol_stolb = 2
             Case 3
                 For i = 1 To 8
                     DataGridView3.Rows.Add()
@@ -424,7 +424,7 @@ Partial Public Class Form1
                     .Rows(7).Cells(1).Value = 0
                     .Rows(7).Cells(2).Value = 0
                 End With
-                kol_stolb = 21
+                kol_stolb = 3
         End Select
         InitGrid3()
     End Sub
