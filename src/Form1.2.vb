@@ -212,4 +212,43 @@ Partial Public Class Form1
         End If
     End Sub
 
+    Private Sub Button10_Click(sender As Object, e As EventArgs) Handles Button10.Click
+        If Button10.BackColor = Green Then
+        Else
+            Randomize()
+            If Button10.BackColor <> Azure Then i_qwes(8) = Int(Rnd() * 10 + 1)
+            Button10.BackColor = Azure
+            Button8.Text = qwes(8, i_qwes(8))
+            rp = repl(8, i_qwes(8))
+            TextBox2.Text = ""
+            num_qv4 = 23
+        End If
+    End Sub
+
+    Private Sub Button11_Click(sender As Object, e As EventArgs) Handles Button11.Click
+        If Button11.BackColor = Green Then
+        Else
+            Randomize()
+            If Button11.BackColor <> Azure Then i_qwes(9) = Int(Rnd() * 10 + 1)
+            Button11.BackColor = Azure
+            Button8.Text = qwes(9, i_qwes(9))
+            rp = repl(9, i_qwes(9))
+            TextBox2.Text = ""
+            num_qv4 = 24
+        End If
+    End Sub
+
+    Private Sub Button12_Click(sender As Object, e As EventArgs) Handles Button12.Click
+        If Button12.BackColor = Green Then
+        Else
+            Randomize()
+            If Button12.BackColor <> Azure Then i_qwes(10) = Int(Rnd() * 10 + 1)
+            Button12.BackColor = Azure
+            Button8.Text = qwes(10, i_qwes(10))
+            rp = repl(10, i_qwes(10))
+            TextBox2.Text = ""
+            num_qv4 = 25
+        End If
+    End Sub
+
 End Class

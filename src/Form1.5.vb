@@ -374,6 +374,205 @@ Partial Public Class Form1
         num_job = 22
     End Sub
 
+    Private Sub Button121_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button121.Click
+        With DataGridView1
+            .Columns(2).HeaderText = "- A"
+            .Columns(3).HeaderText = "A v B"
+            .Columns(4).HeaderText = "- (A v B)"
+            .Columns(5).HeaderText = "- A -> - (A v B)"
+            .Columns(3).Visible = True
+            .Columns(4).Visible = True
+            .Columns(5).Visible = True
+        End With
+        Call InitGrid()
+        Label10.Text = "- A -> - (A v B)"
+        Button121.BackColor = Color.RosyBrown
+        num_job = 23
+    End Sub
+
+    Private Sub Button122_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button122.Click
+        With DataGridView1
+            .Columns(2).HeaderText = "- A"
+            .Columns(3).HeaderText = "- B"
+            .Columns(4).HeaderText = "A v - B"
+            .Columns(5).HeaderText = "- A ^ (A v - B)"
+            .Columns(3).Visible = True
+            .Columns(4).Visible = True
+            .Columns(5).Visible = True
+        End With
+        Call InitGrid()
+        Label10.Text = "- A ^ (A v - B)"
+        Button122.BackColor = Color.RosyBrown
+        num_job = 24
+    End Sub
+
+    Private Sub Button123_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button123.Click
+        With DataGridView1
+            .Columns(2).HeaderText = "- A"
+            .Columns(3).HeaderText = "- B"
+            .Columns(4).HeaderText = "A ^ - B"
+            .Columns(5).HeaderText = "- A v (A ^ - B)"
+            .Columns(3).Visible = True
+            .Columns(4).Visible = True
+            .Columns(5).Visible = True
+        End With
+        Call InitGrid()
+        Label10.Text = "- A v (A ^ - B)"
+        Button123.BackColor = Color.RosyBrown
+        num_job = 25
+    End Sub
+
+    Private Sub Button128_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button128.Click
+        With DataGridView1
+            .Columns(2).HeaderText = "- B"
+            .Columns(3).HeaderText = "A ^ - B"
+            .Columns(4).HeaderText = "(A ^ - B) <-> B"
+            .Columns(3).Visible = True
+            .Columns(4).Visible = True
+            .Columns(5).Visible = False
+        End With
+        Call InitGrid()
+        Label10.Text = "(A ^ - B) <-> B"
+        Button128.BackColor = Color.RosyBrown
+        num_job = 26
+    End Sub
+
+    Private Sub Button127_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button127.Click
+        With DataGridView1
+            .Columns(2).HeaderText = "- B"
+            .Columns(3).HeaderText = "A ^ - B"
+            .Columns(4).HeaderText = "B v (A ^ - B)"
+            .Columns(5).HeaderText = "- (B v (A ^ - B))"
+            .Columns(3).Visible = True
+            .Columns(4).Visible = True
+            .Columns(5).Visible = True
+        End With
+        Call InitGrid()
+        Label10.Text = "- (B v (A ^ - B))"
+        Button127.BackColor = Color.RosyBrown
+        num_job = 27
+    End Sub
+
+    Private Sub Button126_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button126.Click
+        With DataGridView1
+            .Columns(2).HeaderText = "- A"
+            .Columns(3).HeaderText = "- A ^ B"
+            .Columns(4).HeaderText = "A v (- A ^ B)"
+            .Columns(5).HeaderText = "- (A v (- A ^ B))"
+            .Columns(3).Visible = True
+            .Columns(4).Visible = True
+            .Columns(5).Visible = True
+        End With
+        Call InitGrid()
+        Label10.Text = "- (A v (- A ^ B))"
+        Button126.BackColor = Color.RosyBrown
+        num_job = 28
+    End Sub
+
+    Private Sub Button125_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button125.Click
+        With DataGridView1
+            .Columns(2).HeaderText = "- A"
+            .Columns(3).HeaderText = "- A v B"
+            .Columns(4).HeaderText = "B -> A"
+            .Columns(5).HeaderText = "(- A v B) ^ (B -> A)"
+            .Columns(3).Visible = True
+            .Columns(4).Visible = True
+            .Columns(5).Visible = True
+        End With
+        Call InitGrid()
+        Label10.Text = "(- A v B) ^ (B -> A)"
+        Button125.BackColor = Color.RosyBrown
+        num_job = 29
+    End Sub
+
+    Private Sub Button124_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button124.Click
+        With DataGridView1
+            .Columns(2).HeaderText = "- A"
+            .Columns(3).HeaderText = "- A -> B"
+            .Columns(4).HeaderText = "(- A -> B) -> B"
+            .Columns(3).Visible = True
+            .Columns(4).Visible = True
+            .Columns(5).Visible = False
+        End With
+        Call InitGrid()
+        Label10.Text = "(- A -> B) -> B"
+        Button124.BackColor = Color.RosyBrown
+        num_job = 30
+    End Sub
+
+    Private Sub Button33_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button33.Click
+        With DataGridView1
+            .Columns(2).HeaderText = "A ⊕ B"
+            .Columns(3).HeaderText = "(A ⊕ B) v A"
+            .Columns(3).Visible = True
+            .Columns(4).Visible = False
+            .Columns(5).Visible = False
+        End With
+        Call InitGrid()
+        Label10.Text = "(A ⊕ B) v A"
+        Button33.BackColor = Color.RosyBrown
+        num_job = 31
+    End Sub
+
+    Private Sub Button17_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button17.Click
+        With DataGridView1
+            .Columns(2).HeaderText = "A ⊕ B"
+            .Columns(3).HeaderText = "(A ⊕ B) v B"
+            .Columns(3).Visible = True
+            .Columns(4).Visible = False
+            .Columns(5).Visible = False
+        End With
+        Call InitGrid()
+        Label10.Text = "(A ⊕ B) v B"
+        Button17.BackColor = Color.RosyBrown
+        num_job = 32
+    End Sub
+
+    Private Sub Button16_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button16.Click
+        With DataGridView1
+            .Columns(2).HeaderText = "- A"
+            .Columns(3).HeaderText = "A <-> B"
+            .Columns(4).HeaderText = "- A | (A <-> B)"
+            .Columns(3).Visible = True
+            .Columns(4).Visible = True
+            .Columns(5).Visible = False
+        End With
+        Call InitGrid()
+        Label10.Text = "- A | (A <-> B)"
+        Button16.BackColor = Color.RosyBrown
+        num_job = 33
+    End Sub
+
+    Private Sub Button15_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button15.Click
+        With DataGridView1
+            .Columns(2).HeaderText = "- B"
+            .Columns(3).HeaderText = "A ⊕ - B"
+            .Columns(4).HeaderText = "A <-> (A ⊕ - B)"
+            .Columns(3).Visible = True
+            .Columns(4).Visible = True
+            .Columns(5).Visible = False
+        End With
+        Call InitGrid()
+        Label10.Text = "A <-> (A ⊕ - B)"
+        Button15.BackColor = Color.RosyBrown
+        num_job = 34
+    End Sub
+
+    Private Sub Button14_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button14.Click
+        With DataGridView1
+            .Columns(2).HeaderText = "- B"
+            .Columns(3).HeaderText = "A <-> B"
+            .Columns(4).HeaderText = "- B -> (A <-> B)"
+            .Columns(3).Visible = True
+            .Columns(4).Visible = True
+            .Columns(5).Visible = False
+        End With
+        Call InitGrid()
+        Label10.Text = "- B -> (A <-> B)"
+        Button14.BackColor = Color.RosyBrown
+        num_job = 35
+    End Sub
+
 #Region "Автозамещ"
     Private Sub Button93_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button93.Click
         Label13.Text = "A v B v C"

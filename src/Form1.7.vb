@@ -248,6 +248,111 @@ Partial Public Class Form1
         Init_tab2()
     End Sub
 
+    Private Sub Button129_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button129.Click
+        Label13.Text = "(A v B) ⊕ C"
+        Button129.BackColor = Color.RosyBrown
+        num_job2 = 31
+        Init_tab2()
+    End Sub
+
+    Private Sub Button47_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button47.Click
+        Label13.Text = "A ⊕ (B ⊕ C)"
+        Button47.BackColor = Color.RosyBrown
+        num_job2 = 32
+        Init_tab2()
+    End Sub
+
+    Private Sub Button46_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button46.Click
+        Label13.Text = "(A ⊕ B) ⊕ C"
+        Button46.BackColor = Color.RosyBrown
+        num_job2 = 33
+        Init_tab2()
+    End Sub
+
+    Private Sub Button45_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button45.Click
+        Label13.Text = "(A ↓ B) ↓ C"
+        Button45.BackColor = Color.RosyBrown
+        num_job2 = 34
+        Init_tab2()
+    End Sub
+
+    Private Sub Button44_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button44.Click
+        Label13.Text = "(A | B) | C"
+        Button44.BackColor = Color.RosyBrown
+        num_job2 = 35
+        Init_tab2()
+    End Sub
+
+    Private Sub Button43_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button43.Click
+        Label13.Text = "(A -> B) <-> C"
+        Button43.BackColor = Color.RosyBrown
+        num_job2 = 36
+        Init_tab2()
+    End Sub
+
+    Private Sub Button42_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button42.Click
+        Label13.Text = "(A -> B) ⊕ C"
+        Button42.BackColor = Color.RosyBrown
+        num_job2 = 37
+        Init_tab2()
+    End Sub
+
+    Private Sub Button41_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button41.Click
+        Label13.Text = "A ⊕ (B <-> C)"
+        Button41.BackColor = Color.RosyBrown
+        num_job2 = 38
+        Init_tab2()
+    End Sub
+
+    Private Sub Button40_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button40.Click
+        Label13.Text = "(A ^ B) ⊕ C"
+        Button40.BackColor = Color.RosyBrown
+        num_job2 = 39
+        Init_tab2()
+    End Sub
+
+    Private Sub Button39_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button39.Click
+        Label13.Text = "(A | C) ↓ B"
+        Button39.BackColor = Color.RosyBrown
+        num_job2 = 40
+        Init_tab2()
+    End Sub
+
+    Private Sub Button38_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button38.Click
+        Label13.Text = "(A ↓ C) | B"
+        Button38.BackColor = Color.RosyBrown
+        num_job2 = 41
+        Init_tab2()
+    End Sub
+
+    Private Sub Button37_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button37.Click
+        Label13.Text = "(B -> A) -> C"
+        Button37.BackColor = Color.RosyBrown
+        num_job2 = 42
+        Init_tab2()
+    End Sub
+
+    Private Sub Button36_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button36.Click
+        Label13.Text = "(A ⊕ C) ⊕ B"
+        Button36.BackColor = Color.RosyBrown
+        num_job2 = 43
+        Init_tab2()
+    End Sub
+
+    Private Sub Button35_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button35.Click
+        Label13.Text = "(A <-> B) ↓ C"
+        Button35.BackColor = Color.RosyBrown
+        num_job2 = 44
+        Init_tab2()
+    End Sub
+
+    Private Sub Button34_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button34.Click
+        Label13.Text = "(A <-> B) ^ C"
+        Button34.BackColor = Color.RosyBrown
+        num_job2 = 45
+        Init_tab2()
+    End Sub
+
     ''' <summary>
     ''' Resets DataGridView2 for the exercise just chosen: fresh variable columns, answer columns
     ''' zeroed.
