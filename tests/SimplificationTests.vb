@@ -84,4 +84,17 @@ Public Class SimplificationTests
         Assert.Equal(Color.YellowGreen, f.Button4.BackColor)
         Assert.False(f.Button4.Enabled)
     End Sub
+
+    <Fact>
+    Sub Drills8To10DrawFromTheirGroups()
+        Dim f = Started()
+        Dim drills = {f.Button10, f.Button11, f.Button12}
+        For k As Integer = 0 To 2
+            Press(drills(k))
+            f.TextBox2.Text = AnswerShown(f, 8 + k)
+            Press(f.Button110)
+            Assert.Equal(Color.YellowGreen, drills(k).BackColor)
+            Assert.False(drills(k).Enabled)
+        Next
+    End Sub
 End Class

@@ -48,6 +48,18 @@ Public Class ThreeVariableTests
     End Sub
 
     <Fact>
+    Sub Exercise45IsGraded()
+        Dim f = Started()
+        Press(f.Button34)
+        Assert.Equal("(A <-> B) ^ C", f.Label13.Text)
+        Enter(f.DataGridView2, 3, "01000001")
+        f.TextBox12.Text = "4"
+        Press(f.Button71)
+        Assert.Equal(Color.YellowGreen, f.Button34.BackColor)
+        Assert.False(f.Button34.Enabled)
+    End Sub
+
+    <Fact>
     Sub HeaderButtonsCopyTheirBoxes()
         Dim f = Started()
         Dim pairs = {(f.TextBox1, f.Button102), (f.TextBox4, f.Button103), (f.TextBox5, f.Button104), (f.TextBox6, f.Button105),

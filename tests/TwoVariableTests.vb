@@ -41,4 +41,36 @@ Public Class TwoVariableTests
         Press(f.Button70)
         Assert.False(f.Button67.Enabled)
     End Sub
+
+    <Fact>
+    Sub Exercise23ReadsFourColumns()
+        Dim f = Started()
+        Dim g = f.DataGridView1
+        Press(f.Button121)
+        Assert.Equal("- A -> - (A v B)", f.Label10.Text)
+        Assert.Equal("- (A v B)", g.Columns(4).HeaderText)
+        Assert.True(g.Columns(5).Visible)
+        Enter(g, 2, "1100")
+        Enter(g, 3, "0111")
+        Enter(g, 4, "1000")
+        Enter(g, 5, "1011")
+        Press(f.Button70)
+        Assert.False(f.Button121.Enabled)
+    End Sub
+
+    <Fact>
+    Sub Exercise33UsesTheShefferStroke()
+        Dim f = Started()
+        Dim g = f.DataGridView1
+        Press(f.Button121)
+        Press(f.Button16)
+        Assert.Equal("- A | (A <-> B)", f.Label10.Text)
+        Assert.False(g.Columns(5).Visible)
+        Enter(g, 2, "1100")
+        Enter(g, 3, "1001")
+        Enter(g, 4, "0111")
+        Press(f.Button70)
+        Assert.Equal(Color.YellowGreen, f.Button16.BackColor)
+        Assert.False(f.Button16.Enabled)
+    End Sub
 End Class
