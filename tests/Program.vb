@@ -12,9 +12,13 @@ Module Program
         Return f
     End Function
 
-    ''' <summary>A user's click: only on an enabled button.</summary>
+    ''' <summary>
+    ''' A user's click: only on an enabled button. Application.Exit() first posts a quit to this
+    ''' thread, so that a MsgBox the click brings up takes it and returns at once.
+    ''' </summary>
     Sub Press(c As Control)
         Assert.True(c.Enabled, c.Text & " is disabled")
+        Application.Exit()
         GetType(Control).GetMethod("OnClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(c, {EventArgs.Empty})
     End Sub
 

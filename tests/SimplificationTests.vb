@@ -23,10 +23,12 @@ Public Class SimplificationTests
         Dim f = Started()
         Dim buttons = {f.Button30, f.Button31, f.Button32, f.Button28, f.Button29, f.Button27, f.Button26, f.Button25,
                        f.Button24, f.Button23, f.Button22, f.Button21, f.Button20, f.Button19, f.Button18}
+        Dim questions = {f.Label37, f.Label38, f.Label39, f.Label40, f.Label41, f.Label42, f.Label43, f.Label44,
+                         f.Label45, f.Label46, f.Label47, f.Label48, f.Label49, f.Label50, f.Label51}
         Dim answers = {"A", "0", "AvB", "BvA", "A", "Av-B", "A", "1", "AvB", "1", "BvA", "-BvA", "-AvB", "B", "1"}
         For k As Integer = 0 To 14
             Press(buttons(k))
-            Assert.Equal(CType(f.GetType().GetProperty("Label" & (37 + k), BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(f), Label).Text, f.Button8.Text)
+            Assert.Equal(questions(k).Text, f.Button8.Text)
             f.TextBox2.Text = answers(k)
             Press(f.Button110)
             Assert.False(buttons(k).Enabled, "exercise " & (k + 1))
