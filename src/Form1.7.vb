@@ -579,9 +579,7 @@ Partial Public Class Form1
     End Sub
 
     Sub Zapoln_result()
-        For k As Integer = 0 To UBound(log_result)
-            log_result(k) = 0
-        Next
+        Array.Clear(log_result, 0, log_result.Length)
     End Sub
 
 #Region "Работа с лог. переменными"
