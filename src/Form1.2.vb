@@ -98,6 +98,9 @@ Partial Public Class Form1
         If Button5.BackColor = Azure Then i = 5
         If Button6.BackColor = Azure Then i = 6
         If Button7.BackColor = Azure Then i = 7
+        ' The drill on screen wins over one left Azure behind it: Buttons 1 to 7 set num_qv4 to 16
+        ' through 22 when they show their question.
+        If num_qv4 >= 16 And num_qv4 <= 22 Then i = num_qv4 - 15
         Select Case i
             Case 1
                 ' A wrong answer leaves the button Azure, so the same question stays on screen.
@@ -136,13 +139,12 @@ Partial Public Class Form1
             Case 7
                 If TextBox2.Text = repl(7, i_qwes(7)) Then
                     Button7.BackColor = Green
-                    ' Praise is checked only here, so it appears only when the seventh question is
-                    ' the last one answered correctly.
-                    If Button1.BackColor = g And Button2.BackColor = g And Button3.BackColor = g And Button4.BackColor = g And Button5.BackColor = g And Button6.BackColor = g Then
-                        TextBox3.Text = "Молодец!"
-                    End If
                 End If
         End Select
+        ' Praise is checked after every answer, so the drills may be answered in any order.
+        If Button1.BackColor = g And Button2.BackColor = g And Button3.BackColor = g And Button4.BackColor = g And Button5.BackColor = g And Button6.BackColor = g And Button7.BackColor = g Then
+            TextBox3.Text = "Молодец!"
+        End If
     End Sub
 
     Private Sub Button2_Click(sender As Object, e As EventArgs) Handles Button2.Click

@@ -264,7 +264,7 @@ Partial Public Class Form1
         qwes(10, 9) = "-(Cv-AvB)^(Cv-B)"
         repl(10, 9) = "-C^A^-B"
         qwes(10, 10) = "-(A^-B^C)^(A^-C)"
-        repl(10, 10) = "-AvBv-C"
+        repl(10, 10) = "A^-C"
 
         ' 4 rows give the 2^2 input combinations. They must exist before InitGrid writes rows 0 to
         ' 3.

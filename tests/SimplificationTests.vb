@@ -67,6 +67,11 @@ Public Class SimplificationTests
         Assert.Equal(shown, f.Button8.Text)
         Assert.Equal(Color.Azure, f.Button1.BackColor)
 
+        ' Drill 3 drawn and left open: Ввод checks drill 1, the one on screen.
+        Press(f.Button3)
+        Press(f.Button1)
+        Assert.Equal(Color.Azure, f.Button3.BackColor)
+
         Dim drills = {f.Button1, f.Button2, f.Button3, f.Button4, f.Button5, f.Button6, f.Button7}
         For group As Integer = 1 To 7
             Assert.Equal(Color.Azure, drills(group - 1).BackColor)
@@ -98,5 +103,18 @@ Public Class SimplificationTests
             Assert.Equal(Color.YellowGreen, drills(k).BackColor)
             Assert.False(drills(k).Enabled)
         Next
+    End Sub
+
+    <Fact>
+    Sub Drill10Question10TakesItsSimplifiedForm()
+        Dim f = Started()
+        ' An Azure drill keeps the question it holds: question 10 of group 10.
+        GetType(Form1).GetField("i_qwes", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(f)(10) = 10
+        f.Button12.BackColor = Color.Azure
+        Press(f.Button12)
+        Assert.Equal("-(A^-B^C)^(A^-C)", f.Button8.Text)
+        f.TextBox2.Text = "A^-C"
+        Press(f.Button110)
+        Assert.Equal(Color.YellowGreen, f.Button12.BackColor)
     End Sub
 End Class
