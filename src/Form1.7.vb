@@ -183,6 +183,7 @@ Partial Public Class Form1
         Label13.Text = "-(A<->B)->C"
         Button73.BackColor = Color.RosyBrown
         num_job2 = 21
+        Init_tab2()
     End Sub
 
     Private Sub Button72_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button72.Click

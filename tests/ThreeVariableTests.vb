@@ -14,6 +14,12 @@ Public Class ThreeVariableTests
             Assert.Equal("01111111", Column(g, 3))
         Next
         f.TextBox12.Text = "4"
+        ' A cell that is not a number is a wrong answer, not a failure of the check.
+        g.Rows(0).Cells(3).Value = "x"
+        Press(f.Button71)
+        Assert.True(f.Button93.Enabled)
+        Assert.Equal("00000000", Column(g, 3))
+        Enter(g, 3, "01111111")
         Press(f.Button71)
         Assert.Equal(Color.YellowGreen, f.Button93.BackColor)
         Assert.False(f.Button93.Enabled)
@@ -44,6 +50,10 @@ Public Class ThreeVariableTests
         Enter(g, 5, "11111111")
         Press(f.Button92)
         Assert.Equal("A ^ B ^ C", f.Label13.Text)
+        Assert.Equal("00000000", Column(g, 5))
+        Enter(g, 5, "11111111")
+        Press(f.Button73)
+        Assert.Equal("-(A<->B)->C", f.Label13.Text)
         Assert.Equal("00000000", Column(g, 5))
     End Sub
 

@@ -25,6 +25,14 @@ Public Class TwoVariableTests
         Enter(g, 2, "1111")
         Press(f.Button70)
         Assert.Equal("1111", Column(g, 2))
+
+        ' A cell that is not a number is a wrong answer, not a failure of the check.
+        Press(f.Button49)
+        Enter(g, 2, "0011")
+        g.Rows(0).Cells(2).Value = "x"
+        Press(f.Button70)
+        Assert.True(f.Button49.Enabled)
+        Assert.Equal("0000", Column(g, 2))
     End Sub
 
     <Fact>
