@@ -1,6 +1,5 @@
 <Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
 Partial Class Form1
-    Inherits System.Windows.Forms.Form
 
     'Примечание: следующая процедура является обязательной для конструктора форм Windows Forms
     <System.Diagnostics.DebuggerStepThrough()> _

@@ -3,7 +3,6 @@ Imports System.Drawing.Color
 Imports System.Drawing.Drawing2D
 Imports System.Drawing
 Partial Public Class Form1
-    Inherits System.Windows.Forms.Form
 
     Friend WithEvents Column23 As System.Windows.Forms.DataGridViewTextBoxColumn
     Friend WithEvents Column24 As System.Windows.Forms.DataGridViewTextBoxColumn

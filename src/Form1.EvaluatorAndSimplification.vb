@@ -1,5 +1,4 @@
 Partial Public Class Form1
-    Inherits Form
 
     ''' <summary>
     ''' Fills the grid column k_st with the result of the operation in log_current for every

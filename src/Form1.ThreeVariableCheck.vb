@@ -1,6 +1,5 @@
 Imports System.Math
 Partial Public Class Form1
-    Inherits Form
 
     ''' <summary>
     ''' The 0-based index of the result column that Button71 grades.

@@ -1,5 +1,4 @@
 Partial Public Class Form1
-    Inherits System.Windows.Forms.Form
 
     Friend WithEvents Button72 As System.Windows.Forms.Button
     Friend WithEvents Button73 As System.Windows.Forms.Button
