@@ -87,7 +87,6 @@ Partial Public Class Form1
     End Sub
 
     Private Sub Button9_Click(sender As Object, e As EventArgs) Handles Button9.Click  'Кнопка Ввод
-        Dim ua As Integer
         ' Later checks override earlier ones, so if several buttons are still Azure, the
         ' highest-numbered one is checked. If none is Azure, i keeps the value it had before.
         If Button1.BackColor = Azure Then i = 1

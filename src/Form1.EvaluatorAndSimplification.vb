@@ -77,7 +77,7 @@ Partial Public Class Form1
         ' The tail starts at num_current + 1, so num_current must point to the last character of
         ' the match. Example: "AvB^C" with s_column(1) = "AvB" gives ss = 1 and ss2 = 5 - 1 - 3 +
         ' 1 = 2. The tail "^C" is taken from index 3.
-        If ss2 > 0 Then ss1 = ss1 & log_expression.Substring((num_current + 1), ss2)
+        If ss2 > 0 Then ss1 = ss1 & log_expression.Substring(num_current + 1, ss2)
         log_expression = ss1
         ' kol_op counts substitutions. s_col rows 1..kol_op are what call_column searches.
         kol_op = kol_op + 1
@@ -147,7 +147,7 @@ Partial Public Class Form1
             ' both brackets are dropped.
             f = Microsoft.VisualBasic.Left(logical_expression, num_skobok(i, 1) - 1)
             ss = Len(logical_expression) - num_skobok(i, 2)
-            f = f & e & logical_expression.Substring((num_skobok(i, 2)), ss)
+            f = f & e & logical_expression.Substring(num_skobok(i, 2), ss)
             logical_expression = f
             'вставка: изменение нумерация скобок после ликвидации скобки (каждый раз после ликвидации продвигаемся от конца к вершине, не ликвидируя первой скобки)
             For jjj = 1 To i

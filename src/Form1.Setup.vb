@@ -28,7 +28,7 @@ Partial Public Class Form1
         ' Azure means a question was already drawn for this group, so clicking again keeps the
         ' same index and the same question. Otherwise Int(10 * Rnd() + 1) gives 1 to 10; for
         ' example, Rnd() = 0.37 gives Int(4.7) = 4.
-        If Not Button7.BackColor = Color.Azure Then i_qwes(7) = Int((10 * Rnd()) + 1)
+        If Not Button7.BackColor = Color.Azure Then i_qwes(7) = Int(10 * Rnd() + 1)
         Button7.BackColor = Color.Azure
         ' qwes and repl share the same indices, so the shown expression and rp, the expected
         ' answer, always come from the same entry of group 7.
