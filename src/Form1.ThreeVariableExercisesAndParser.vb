@@ -43,7 +43,7 @@ Partial Public Class Form1
 
     ''' <summary>
     ''' Each preset button shows its expression in Label13, marks itself with RosyBrown and stores
-    ''' its task number in num_job2 (2 to 30).
+    ''' its task number in num_job2 (2 to 45).
     ''' </summary>
     Private Sub Button92_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button92.Click
         Label13.Text = "A ^ B ^ C"
