@@ -107,48 +107,48 @@ Partial Public Class Form1
     ''' positions of "(" and ")".
     ''' </summary>
     Sub Yes_skob()
-        Dim e, f As String
+        Dim skob_expression, new_expression As String
         Dim ss As Integer
         For i As Integer = kol_skobok_o To 1 Step -1
             ss = num_skobok(i, 2) - num_skobok(i, 1) - 1
             ' Starting at 0-based index num_skobok(i, 1) and taking close - open - 1 characters
             ' yields only the text between the brackets.
-            e = logical_expression.Substring(num_skobok(i, 1), ss)
+            skob_expression = logical_expression.Substring(num_skobok(i, 1), ss)
             ' Each pass reduces one operator until only one symbol is left.
-            Do While Len(e) > 1
-                Dim c1 As String
-                c1 = "-"
+            Do While Len(skob_expression) > 1
+                Dim log_scan As String
+                log_scan = "-"
                 ' Operators are searched in the order -, ^, =, v, >. The first one present is the
-                ' next to be reduced, and num_current is its 1-based position in e.
-                Do Until c1 = "End"
-                    ss = InStr(1, e, c1)
+                ' next to be reduced, and num_current is its 1-based position in skob_expression.
+                Do Until log_scan = "End"
+                    ss = InStr(1, skob_expression, log_scan)
                     If ss > 0 Then
-                        log_current = c1
+                        log_current = log_scan
                         num_current = ss
                         Exit Do
                     Else
-                        Select Case c1
+                        Select Case log_scan
                             Case "-"
-                                c1 = "^"
+                                log_scan = "^"
                             Case "^"
-                                c1 = "="
+                                log_scan = "="
                             Case "="
-                                c1 = "v"
+                                log_scan = "v"
                             Case "v"
-                                c1 = ">"
+                                log_scan = ">"
                             Case ">"
-                                c1 = "End"
+                                log_scan = "End"
                         End Select
                     End If
                 Loop
-                e = No_skob(e)
+                skob_expression = No_skob(skob_expression)
             Loop
             ' Left keeps everything before "(". The Substring below starts right after ")", so
             ' both brackets are dropped.
-            f = Microsoft.VisualBasic.Left(logical_expression, num_skobok(i, 1) - 1)
+            new_expression = Microsoft.VisualBasic.Left(logical_expression, num_skobok(i, 1) - 1)
             ss = Len(logical_expression) - num_skobok(i, 2)
-            f = f & e & logical_expression.Substring(num_skobok(i, 2), ss)
-            logical_expression = f
+            new_expression = new_expression & skob_expression & logical_expression.Substring(num_skobok(i, 2), ss)
+            logical_expression = new_expression
             'вставка: изменение нумерация скобок после ликвидации скобки (каждый раз после ликвидации продвигаемся от конца к вершине, не ликвидируя первой скобки)
             For jjj = 1 To i
                 ' The bracket pair of length close - open + 1 became one character, so positions
